@@ -27,7 +27,8 @@ Public Class Quarilor
 
     Private Sub XP_Click(sender As Object, e As EventArgs) Handles XP.Click
         If Exp >= 100 Then
-            Level.Text = nivel + 1
+            nivel += 1
+            Level.Text = nivel
             Exp = 0
         End If
     End Sub

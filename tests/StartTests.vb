@@ -63,5 +63,6 @@ Public Class StartTests
         Click(status.XP)
         Assert.Equal("3", status.Level.Text)
         Assert.Equal(0, Module1.Exp)
+        Assert.Equal(3, Module1.nivel)
     End Sub
 End Class
