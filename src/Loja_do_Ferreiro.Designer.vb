@@ -93,7 +93,7 @@ Partial Class Loja_do_Ferreiro
         Me.Label1.Text = "Ora viva aventureiro!" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Sinto essa energia vinda " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "de ti. Espero b" &
     "em que " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "tenhas dinheiro."
         '
-        'Lofa_do_Ferreiro
+        'Loja_do_Ferreiro
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -105,7 +105,7 @@ Partial Class Loja_do_Ferreiro
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.PictureBox1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
-        Me.Name = "Lofa_do_Ferreiro"
+        Me.Name = "Loja_do_Ferreiro"
         Me.Text = "Loja do Ferreiro"
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
