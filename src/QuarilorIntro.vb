@@ -1,5 +1,5 @@
 Public Class QuarilorIntro
-    Private Sub Quarilor1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub QuarilorIntro_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
