@@ -10,12 +10,12 @@ Public Class Quarilor
         Money.Text = Furheil
         ' Bars keep the default 0 to 100 range, so Life, Power, Defense and Exp outside it throw
         ' ArgumentOutOfRangeException.
-        Red.Value = Val(Life)
-        LHeart.Text = Val(Life) & "/100"
-        Blue.Value = Val(Power)
-        LSword.Text = Val(Power) & "/100"
-        Green.Value = Val(Defense)
-        LShield.Text = Val(Defense) & "/100"
+        Red.Value = Life
+        LHeart.Text = Life & "/100"
+        Blue.Value = Power
+        LSword.Text = Power & "/100"
+        Green.Value = Defense
+        LShield.Text = Defense & "/100"
         XP.Value = Exp
 
     End Sub
